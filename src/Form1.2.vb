@@ -115,10 +115,12 @@ Partial Public Class Form1
         ' Falls back to the standard product file in the program folder when no product file has
         ' been chosen.
         datensatz = GetSetting("pt4", "settings", "datensatz", pfad & "\Produkte\standart.pt4")
+        vmax = GetSetting("pt4", "laufband", "vmax", "3,4")
+        auflösung = GetSetting("pt4", "laufband", "auflösung", "200")
 
-        PictureBox2.Image = New Bitmap(pfad & "\pic\kundeon.bmp")
-        PictureBox3.Image = New Bitmap(pfad & "\pic\karteion.bmp")
-        PictureBox4.Image = New Bitmap(pfad & "\pic\laufbandon.bmp")
+        PictureBox2.Image = New Bitmap(IO.Path.Combine(pfad, "pic", "kundeon.bmp"))
+        PictureBox3.Image = New Bitmap(IO.Path.Combine(pfad, "pic", "karteion.bmp"))
+        PictureBox4.Image = New Bitmap(IO.Path.Combine(pfad, "pic", "laufbandon.bmp"))
         Label21.Text = GetSetting("pt4", "settings", "Feld1", "Freies Feld 1")
         Label22.Text = GetSetting("pt4", "settings", "Feld2", "Freies Feld 1")
         Label23.Text = GetSetting("pt4", "settings", "Feld3", "Freies Feld 1")
@@ -195,6 +197,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
+        GroupBox3.Visible = True
+        GroupBox1.Visible = False
+        GroupBox2.Visible = False
         If GetSetting("aquapc", "setup", "pfad", "error") = "error" Then
             MsgBox("Bitte installieren Sie die Software AquaPC.")
         Else

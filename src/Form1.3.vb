@@ -183,7 +183,7 @@ Partial Public Class Form1
 
         'Bild aus Datei laden
         If IniFile.ReadValue(kundendatei, ComboBox1.Text, "Foto", "no") = "no" Then
-            PictureBox5.Image = New Bitmap(pfad & "\pic\hundnoimg.jpg")
+            PictureBox5.Image = New Bitmap(IO.Path.Combine(pfad, "pic", "hundnoimg.jpg"))
             Label35.Text = "Kein Foto ausgewählt ..."
         Else
             Label35.Text = "Bild:"
@@ -303,11 +303,25 @@ Partial Public Class Form1
         grafik_laden()
     End Sub
 
+    Public Sub grafik_laden()
+        ' zeichnet alle gespeicherten Markierungen 1 bis 5 des Hundes auf PictureBox7
+        g = PictureBox7.CreateGraphics()
+        Dim a As Integer
+        For a = 1 To 5
+            If IniFile.ReadValue(kundendatei, hund, "gra" & a, "false") = "true" Then
+                Dim x As Single = IniFile.ReadValue(kundendatei, hund, "gra" & a & "posx", "0")
+                Dim y As Single = IniFile.ReadValue(kundendatei, hund, "gra" & a & "posy", "0")
+                g.FillRectangle(Brushes.Red, x, y, 12, 12)
+                g.DrawString(a, New Font("Arial", 9, FontStyle.Bold), Brushes.White, x, y)
+            End If
+        Next
+    End Sub
+
     Public Sub kundenkartei_laden()
         GroupBox2.Refresh()
         grafik_laden()
         If IniFile.ReadValue(kundendatei, hund, "Foto", "no") = "no" Then
-            PictureBox6.Image = New Bitmap(pfad & "\pic\hundnoimg.jpg")
+            PictureBox6.Image = New Bitmap(IO.Path.Combine(pfad, "pic", "hundnoimg.jpg"))
         Else
             If IO.File.Exists(IniFile.ReadValue(kundendatei, hund, "Foto", "error")) Then
                 PictureBox6.Image = New Bitmap(IniFile.ReadValue(kundendatei, hund, "Foto", "error"))

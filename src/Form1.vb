@@ -4,6 +4,7 @@ Partial Public Class Form1
     Dim kundegewählt As Boolean = False
     Dim hund As String = "notset"
     Dim grastatus As Single = 1
+    Dim g As Graphics
     Dim speicherstatus As Boolean = True
     Dim laufband As Boolean = False
     Dim MaxSpeed As Single = 0

@@ -1,3 +1,5 @@
+Imports System.Runtime.InteropServices
+
 ''' <summary>
 ''' Thin wrappers over the ANSI kernel32 profile functions. Every call opens the file at the given
 ''' path directly, and nothing is cached between calls.
@@ -9,10 +11,10 @@ Module IniFile
     Private Declare Function WritePrivateProfileString _
       Lib "kernel32" _
       Alias "WritePrivateProfileStringA" ( _
-      ByVal lpApplicationname As String, _
-      ByVal lpKeyName As String, _
-      ByVal lsString As String, _
-      ByVal lplFilename As String) As Integer
+      <MarshalAs(UnmanagedType.LPStr)> ByVal lpApplicationname As String, _
+      <MarshalAs(UnmanagedType.LPStr)> ByVal lpKeyName As String, _
+      <MarshalAs(UnmanagedType.LPStr)> ByVal lsString As String, _
+      <MarshalAs(UnmanagedType.LPStr)> ByVal lplFilename As String) As Integer
     ' The WritePrivateProfileString function copies a string into the specified section of 
     ' an initialization file. The following sub uses this function in a simple way to copy 
     ' the specified Setting with your value in the specific Key into the ini file. 
@@ -20,12 +22,12 @@ Module IniFile
     Private Declare Function GetPrivateProfileString _
     Lib "kernel32" _
     Alias "GetPrivateProfileStringA" ( _
-    ByVal lpApplicationname As String, _
-    ByVal lpKeyName As String, _
-    ByVal lpDefault As String, _
+    <MarshalAs(UnmanagedType.LPStr)> ByVal lpApplicationname As String, _
+    <MarshalAs(UnmanagedType.LPStr)> ByVal lpKeyName As String, _
+    <MarshalAs(UnmanagedType.LPStr)> ByVal lpDefault As String, _
     ByVal lpReturnedString As String, _
     ByVal nSize As Integer, _
-    ByVal lpFileName As String) As Integer
+    <MarshalAs(UnmanagedType.LPStr)> ByVal lpFileName As String) As Integer
     ' This function retrieves a string from the specified section in an initialization file. 
     ' This function is used in the following ReadValue Function to find a specified Setting in 
     ' a Key
