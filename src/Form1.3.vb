@@ -24,13 +24,11 @@ Partial Public Class Form1
         ' alle Hunde-Dateien des Kunden löschen
         daten = System.IO.Directory.GetFiles(pfad & "\Hundertf\")
         For zaehler = 0 To daten.Length - 1
-            ' "\Hundertf\" is 10 characters, so this strips pfad and the folder and leaves the
-            ' bare file name, e.g. a full path of pfad.Length + 10 + 20 characters leaves the
-            ' 20-character "Name,Vorname,Hund.htf".
-            datei = Strings.Right(daten(zaehler), daten(zaehler).Length - pfad.Length - 10)
+            ' the bare file name, e.g. "Name,Vorname,Hund.htf"
+            datei = IO.Path.GetFileName(daten(zaehler))
             ' Dog files are named Name,Vorname,Hundename.htf by Button4, so every file whose name
-            ' begins with "Name,Vorname" is treated as belonging to this client and deleted.
-            If Strings.Left(datei, kundenname.Length + kundenvorname.Length + 1) = kundenname & "," & kundenvorname Then System.IO.File.Delete(daten(zaehler))
+            ' begins with "Name,Vorname," is treated as belonging to this client and deleted.
+            If Strings.Left(datei, kundenname.Length + kundenvorname.Length + 2) = kundenname & "," & kundenvorname & "," Then System.IO.File.Delete(daten(zaehler))
         Next
         ' Kunden .ini löschen
         System.IO.File.Delete(pfad & "\Kunden\" & kundenname & "," & kundenvorname & ".ini")

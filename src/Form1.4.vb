@@ -138,7 +138,7 @@ Partial Public Class Form1
             ' The match is case-sensitive and on the last three characters, so only names ending
             ' exactly in "xls" are listed.
             If Strings.Right(files(i - 1), 3) = "xls" Then
-                ListBox3.Items.Add(Strings.Right(files(i - 1), files(i - 1).Length - Pfadz.Length))
+                ListBox3.Items.Add(Path.GetFileName(files(i - 1)))
             End If
         Next
 

@@ -1,0 +1,87 @@
+Imports System.IO
+Imports System.Reflection
+Imports NPOI.HSSF.UserModel
+Imports NPOI.SS.Util
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Each test gets its own program folder, laid out as the build lays it out, with the stand-ins
+''' registered as the README's start command registers them; Starten then creates Form1 as
+''' My.Application does.
+''' </summary>
+Public MustInherit Class Programmtest
+    Implements IDisposable
+
+    Protected ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "SelmeLin-" & Guid.NewGuid().ToString("N"))
+
+    Protected Sub New()
+        Dim quelle As String = AppDomain.CurrentDomain.BaseDirectory
+        For Each unterordner As String In New String() {"Kunden", "Kundendaten", "Hundertf", "rtf", "pic", "Produkte"}
+            Directory.CreateDirectory(Path.Combine(Ordner, unterordner))
+        Next
+        For Each datei As String In New String() {"neu.knd", "neu.ktf", "neu.htf", "rechnung.xls", "laufband.xls", "Produkte/standart.pt4", "pic/kundeon.bmp", "pic/karteion.bmp", "pic/laufbandon.bmp", "pic/hundnoimg.jpg"}
+            File.Copy(Path.Combine(quelle, datei), Path.Combine(Ordner, datei))
+        Next
+        Directory.SetCurrentDirectory(Ordner)
+        Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("Excel.Application").Close()
+        Environment.SetEnvironmentVariable("K8055_ANALOG", Path.Combine(Ordner, "analog.txt"))
+    End Sub
+
+    Protected Function Starten() As Form1
+        Dim f As Form1 = Global.SelmeLin.My.MyProject.Forms.Form1
+        f.Show()
+        Return f
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Global.SelmeLin.My.MyProject.Forms.Form1 = Nothing
+        Global.SelmeLin.My.MyProject.Forms.Form2 = Nothing
+        Global.SelmeLin.My.MyProject.Forms.Form3 = Nothing
+        Global.SelmeLin.My.MyProject.Forms.Form4 = Nothing
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Directory.Delete(Ordner, True)
+    End Sub
+
+    ''' <summary>Raises an event of a control or timer the way Windows Forms raises it, e.g. "OnClick".</summary>
+    Protected Shared Sub Auslösen(ByVal ziel As Object, ByVal methode As String)
+        ziel.GetType().GetMethod(methode, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Type() {GetType(EventArgs)}, Nothing).Invoke(ziel, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' Runs aktion and answers every message box or dialog that it opens with antwort at once, so
+    ''' that no test waits on one; returns how many were answered.
+    ''' </summary>
+    Protected Shared Function Beantworten(ByVal antwort As DialogResult, ByVal aktion As Action) As Integer
+        Dim anzahl As Integer = 0
+        Dim uhr As New Timer With {.Interval = 20}
+        AddHandler uhr.Tick, Sub()
+                                 For Each fenster As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                     If fenster.Modal And fenster.Visible Then
+                                         fenster.DialogResult = antwort
+                                         anzahl += 1
+                                     End If
+                                 Next
+                             End Sub
+        uhr.Start()
+        Try
+            aktion()
+        Finally
+            uhr.Dispose()
+        End Try
+        Return anzahl
+    End Function
+
+    Protected Sub Analogwert(ByVal wert As Integer)
+        File.WriteAllText(Path.Combine(Ordner, "analog.txt"), CStr(wert))
+    End Sub
+
+    ''' <summary>Reads one cell of the first sheet of a workbook, as the Excel stand-in writes it.</summary>
+    Protected Shared Function Zelle(ByVal datei As String, ByVal adresse As String) As String
+        Using stream As New FileStream(datei, FileMode.Open, FileAccess.Read)
+            Dim z As New CellReference(adresse)
+            Dim zeile = New HSSFWorkbook(stream).GetSheetAt(0).GetRow(z.Row)
+            Return If(zeile Is Nothing OrElse zeile.GetCell(z.Col) Is Nothing, Nothing, zeile.GetCell(z.Col).ToString())
+        End Using
+    End Function
+End Class
