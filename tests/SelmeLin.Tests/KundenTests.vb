@@ -3,17 +3,6 @@ Imports System.IO
 Public Class KundenTests
     Inherits Programmtest
 
-    Private Sub Kunde(ByVal name As String, ByVal vorname As String, ParamArray zeilen() As String)
-        File.WriteAllText(Path.Combine(Ordner, "Kunden", name & "," & vorname & ".ini"), "[Kunde]" & vbCrLf & "Name=" & name & vbCrLf & "Vorname=" & vorname & vbCrLf & String.Join(vbCrLf, zeilen) & vbCrLf)
-        File.Copy(Path.Combine(Ordner, "neu.ktf"), Path.Combine(Ordner, "rtf", name & "," & vorname & ".ktf"))
-        Directory.CreateDirectory(Path.Combine(Ordner, "Kundendaten", name & "_" & vorname))
-    End Sub
-
-    Private Shared Sub Wählen(ByVal f As Form1, ByVal eintrag As String)
-        f.ListBox1.SelectedItem = eintrag
-        f.Button3.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub Neuer_Kunde_bekommt_Datei_Notizen_und_Datenordner()
         Dim f As Form1 = Starten()
@@ -137,7 +126,7 @@ Public Class KundenTests
     <Fact>
     Public Sub Hundefoto_wird_gespeichert_und_ohne_Datei_zurückgesetzt()
         Kunde("Huber", "Eva", "[Bello]", "Name=Bello", "Foto=no")
-        File.Copy(Path.Combine(Ordner, "neu.htf"), Path.Combine(Ordner, "Hundertf", "Huber,Eva,Bello.htf"))
+        Hundekartei("Huber,Eva,Bello")
         Dim foto As String = Path.Combine(Ordner, "bello.jpg")
         File.Copy(Path.Combine(Ordner, "pic", "hundnoimg.jpg"), foto)
         Dim f As Form1 = Starten()

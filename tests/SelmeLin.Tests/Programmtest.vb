@@ -34,6 +34,27 @@ Public MustInherit Class Programmtest
         Return f
     End Function
 
+    ''' <summary>A client file with its notes and data folder; zeilen follow the [Kunde] keys.</summary>
+    Protected Sub Kunde(ByVal name As String, ByVal vorname As String, ParamArray zeilen() As String)
+        File.WriteAllText(Path.Combine(Ordner, "Kunden", name & "," & vorname & ".ini"), "[Kunde]" & vbCrLf & "Name=" & name & vbCrLf & "Vorname=" & vorname & vbCrLf & String.Join(vbCrLf, zeilen) & vbCrLf)
+        File.Copy(Path.Combine(Ordner, "neu.ktf"), Path.Combine(Ordner, "rtf", name & "," & vorname & ".ktf"))
+        Directory.CreateDirectory(Path.Combine(Ordner, "Kundendaten", name & "_" & vorname))
+    End Sub
+
+    Protected Shared Sub Wählen(ByVal f As Form1, ByVal eintrag As String)
+        f.ListBox1.SelectedItem = eintrag
+        f.Button3.PerformClick()
+    End Sub
+
+    ''' <summary>A dog's record file with the sections given, between the markers ##1## to ##12##.</summary>
+    Protected Sub Hundekartei(ByVal datei As String, ParamArray abschnitte() As String)
+        Dim rtf As String = "{\rtf1\ansi "
+        For i As Integer = 1 To 12
+            rtf &= "##" & i & "##\par " & If(i <= abschnitte.Length, abschnitte(i - 1) & "\par ", "")
+        Next
+        File.WriteAllText(Path.Combine(Ordner, "Hundertf", datei & ".htf"), rtf & "}")
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Global.SelmeLin.My.MyProject.Forms.Form1 = Nothing
         Global.SelmeLin.My.MyProject.Forms.Form2 = Nothing
