@@ -972,7 +972,7 @@ Partial Class Form1
         Me.Label93.Name = "Label93"
         Me.Label93.Size = New System.Drawing.Size(45, 13)
         Me.Label93.TabIndex = 18
-        Me.Label93.Text = "Label93"
+        Me.Label93.Text = "0"
         'Label92
         Me.Label92.AutoSize = True
         Me.Label92.Location = New System.Drawing.Point(549, 365)

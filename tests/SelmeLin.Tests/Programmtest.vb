@@ -93,6 +93,12 @@ Public MustInherit Class Programmtest
         Return anzahl
     End Function
 
+    ''' <summary>Shows the treadmill panel through its picture, with no AquaPC registered.</summary>
+    Protected Shared Sub Laufband(ByVal f As Form1)
+        If GetSetting("aquapc", "setup", "pfad", "") <> "" Then DeleteSetting("aquapc")
+        Assert.Equal(1, Beantworten(DialogResult.OK, Sub() Auslösen(f.PictureBox4, "OnClick")))
+    End Sub
+
     Protected Sub Analogwert(ByVal wert As Integer)
         File.WriteAllText(Path.Combine(Ordner, "analog.txt"), CStr(wert))
     End Sub
