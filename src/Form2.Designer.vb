@@ -133,6 +133,7 @@ Partial Class Form2
         Me.TextBox4.Size = New System.Drawing.Size(200, 20)
         Me.TextBox4.TabIndex = 7
         Me.TextBox4.Tag = "settings/freierfilter"
+        Me.TextBox4.Text = "freier Filter"
         '
         'Label5
         '

@@ -5,9 +5,11 @@
 Public Class Form2
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' A setting not yet saved shows what Form1 uses in its place.
+        TextBox6.Text = Form1.datensatz
         For Each feld As Control In Me.Controls
             If TypeOf feld Is TextBox Then
-                feld.Text = GetSetting("pt4", Split(feld.Tag, "/")(0), Split(feld.Tag, "/")(1), "")
+                feld.Text = GetSetting("pt4", Split(feld.Tag, "/")(0), Split(feld.Tag, "/")(1), feld.Text)
             End If
         Next
         CheckBox1.Checked = GetSetting("pt4", "rechnung", "datum", "true")

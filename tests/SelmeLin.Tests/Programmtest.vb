@@ -24,6 +24,13 @@ Public MustInherit Class Programmtest
             File.Copy(Path.Combine(quelle, datei), Path.Combine(Ordner, datei))
         Next
         Directory.SetCurrentDirectory(Ordner)
+        ' Every test starts as the first start in its folder: no settings left from another test.
+        For Each programm As String In {"pt4", "aquapc"}
+            Try
+                DeleteSetting(programm)
+            Catch ex As ArgumentException
+            End Try
+        Next
         Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("Excel.Application").Close()
         Environment.SetEnvironmentVariable("K8055_ANALOG", Path.Combine(Ordner, "analog.txt"))
     End Sub
@@ -31,6 +38,7 @@ Public MustInherit Class Programmtest
     Protected Function Starten() As Form1
         Dim f As Form1 = Global.SelmeLin.My.MyProject.Forms.Form1
         f.Show()
+        Assert.False(f.IsDisposed)
         Return f
     End Function
 
@@ -95,7 +103,6 @@ Public MustInherit Class Programmtest
 
     ''' <summary>Shows the treadmill panel through its picture, with no AquaPC registered.</summary>
     Protected Shared Sub Laufband(ByVal f As Form1)
-        If GetSetting("aquapc", "setup", "pfad", "") <> "" Then DeleteSetting("aquapc")
         Assert.Equal(1, Beantworten(DialogResult.OK, Sub() Auslösen(f.PictureBox4, "OnClick")))
     End Sub
 
