@@ -4,6 +4,7 @@ Module AquaPC
     Sub Main()
         Dim fenster As New Form
         fenster.Text = "AquaPC"
+        fenster.Width = 450
         fenster.Controls.Add(New Label With {.Text = "Platzhalter: Dieses Programm steht hier für AquaPC.", .AutoSize = True, .Left = 20, .Top = 20})
         Application.Run(fenster)
     End Sub
