@@ -96,7 +96,7 @@ static void getrimmt(const char *a, const char *b, char *aus, size_t groesse)
     aus[n] = 0;
 }
 
-/* The section name of a line "[name]", or NULL when the line is no section header. */
+/* The section name of a line "[name]" into name; 0 when the line is no section header. */
 static int abschnitt(const char *zeile, char *name, size_t groesse)
 {
     const char *a = zeile, *b;

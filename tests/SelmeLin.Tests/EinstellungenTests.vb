@@ -29,10 +29,7 @@ Public Class EinstellungenTests
     End Sub
 
     Private Function Produkt() As Form3
-        Kunde("Huber", "Eva", "[Bello]", "Name=Bello")
-        Hundekartei("Huber,Eva,Bello")
-        Dim f As Form1 = Starten()
-        Wählen(f, "Huber,Eva")
+        Dim f As Form1 = Huber_mit_Bello({}, "[Bello]", "Name=Bello")
         f.Button5.PerformClick()
         f.ListBox2.SelectedItem = "Gelenköl"
         f.Button23.PerformClick()

@@ -7,11 +7,7 @@ Public Class KarteiTests
     Private ReadOnly abschnitte() As String = Enumerable.Range(1, 11).Select(Function(i) "Abschnitt " & i).ToArray()
 
     Private Function Kartei(ParamArray hund() As String) As Form1
-        Kunde("Huber", "Eva", {"[Bello]", "Name=Bello", "anm_seit=01.12.2026", "Sitzungen=0", "Foto=no"}.Concat(hund).ToArray())
-        Hundekartei("Huber,Eva,Bello", abschnitte)
-        Dim f As Form1 = Starten()
-        Wählen(f, "Huber,Eva")
-        Return f
+        Return Huber_mit_Bello(abschnitte, {"[Bello]", "Name=Bello", "anm_seit=01.12.2026", "Sitzungen=0", "Foto=no"}.Concat(hund).ToArray())
     End Function
 
     Private Shared Function Abschnittstexte(ByVal f As Form1) As String()

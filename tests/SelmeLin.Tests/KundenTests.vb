@@ -125,12 +125,9 @@ Public Class KundenTests
 
     <Fact>
     Public Sub Hundefoto_wird_gespeichert_und_ohne_Datei_zurückgesetzt()
-        Kunde("Huber", "Eva", "[Bello]", "Name=Bello", "Foto=no")
-        Hundekartei("Huber,Eva,Bello")
+        Dim f As Form1 = Huber_mit_Bello({}, "[Bello]", "Name=Bello", "Foto=no")
         Dim foto As String = Path.Combine(Ordner, "bello.jpg")
         File.Copy(Path.Combine(Ordner, "pic", "hundnoimg.jpg"), foto)
-        Dim f As Form1 = Starten()
-        Wählen(f, "Huber,Eva")
         f.Button5.PerformClick()
         f.OpenFileDialog1.FileName = foto
 

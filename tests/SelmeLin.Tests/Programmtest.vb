@@ -54,6 +54,18 @@ Public MustInherit Class Programmtest
         f.Button3.PerformClick()
     End Sub
 
+    ''' <summary>
+    ''' Starts with the client Huber,Eva chosen; zeilen follow her [Kunde] keys and hold her dog
+    ''' Bello, whose record file gets the sections given.
+    ''' </summary>
+    Protected Function Huber_mit_Bello(ByVal abschnitte() As String, ParamArray zeilen() As String) As Form1
+        Kunde("Huber", "Eva", zeilen)
+        Hundekartei("Huber,Eva,Bello", abschnitte)
+        Dim f As Form1 = Starten()
+        Wählen(f, "Huber,Eva")
+        Return f
+    End Function
+
     ''' <summary>A dog's record file with the sections given, between the markers ##1## to ##12##.</summary>
     Protected Sub Hundekartei(ByVal datei As String, ParamArray abschnitte() As String)
         Dim rtf As String = "{\rtf1\ansi "

@@ -6,10 +6,7 @@ Public Class RechnungTests
     Private ReadOnly daten As String = Path.Combine(Ordner, "Kundendaten", "Huber_Eva")
 
     Private Function Kartei() As Form1
-        Kunde("Huber", "Eva", "Anrede=Frau", "Strasse=Hauptstr. 1", "Ort=23552 Lübeck", "[Bello]", "Name=Bello")
-        Hundekartei("Huber,Eva,Bello")
-        Dim f As Form1 = Starten()
-        Wählen(f, "Huber,Eva")
+        Dim f As Form1 = Huber_mit_Bello({}, "Anrede=Frau", "Strasse=Hauptstr. 1", "Ort=23552 Lübeck", "[Bello]", "Name=Bello")
         f.Button5.PerformClick()
         f.TabControl1.SelectedTab = f.TabPage6
         Return f
