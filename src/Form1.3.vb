@@ -121,7 +121,7 @@ Partial Public Class Form1
         IniFile.schreibe(kundendatei, "kunde", "frei1", TextBox5.Text)
         IniFile.schreibe(kundendatei, "kunde", "frei2", TextBox6.Text)
         IniFile.schreibe(kundendatei, "kunde", "frei3", TextBox12.Text)
-        RichTextBox1.SaveFile(pfad & "\rtf\" & Label19.Text & "," & Label20.Text & ".ktf")
+        RichTextBox1.SaveFile(pfad & "\rtf\" & Label19.Text & "," & Label20.Text & ".ktf", RichTextBoxStreamType.RichText)
         lade_kunde()
     End Sub
 
@@ -451,7 +451,7 @@ Partial Public Class Form1
 
         ' Section 10 gets a timestamp line each time the card is opened, and it is written back on
         ' every save, so the log grows with each saved visit.
-        RichTextBox14.AppendText(vbCr & vbCr & "Aufruf am : " & Date.Now.ToString & vbCr & vbCr)
+        RichTextBox14.AppendText(vbLf & vbLf & "Aufruf am : " & Date.Now.ToString & vbLf & vbLf)
 
     End Sub
 
@@ -496,10 +496,10 @@ Partial Public Class Form1
 
         ' The marker layout and box order here must match the parsing in kundendatei_speichern's
         ' counterpart kundenkartei_laden; only plain .Text is taken, so formatting inside the
-        ' section boxes is not kept, and the vbCr around each section is removed again by Trim on
+        ' section boxes is not kept, and the vbLf around each section is removed again by Trim on
         ' load.
-        RichTextBox16.Text = "##1##" & vbCr & RichTextBox4.Text & vbCr & "##2##" & vbCr & RichTextBox5.Text & vbCr & "##3##" & vbCr & RichTextBox6.Text & vbCr & "##4##" & vbCr & RichTextBox7.Text & vbCr & "##5##" & vbCr & RichTextBox8.Text & vbCr & "##6##" & vbCr & RichTextBox10.Text & vbCr & "##7##" & vbCr & RichTextBox11.Text & vbCr & "##8##" & vbCr & RichTextBox12.Text & vbCr & "##9##" & vbCr & RichTextBox13.Text & vbCr & "##10##" & vbCr & RichTextBox14.Text & vbCr & "##11##" & vbCr & RichTextBox15.Text & vbCr & "##12##" & vbCr
-        RichTextBox16.SaveFile(pfad & "\Hundertf\" & IniFile.ReadValue(kundendatei, "Kunde", "Name", "fehler") & "," & IniFile.ReadValue(kundendatei, "Kunde", "Vorname", "fehler") & "," & hund & ".htf")
+        RichTextBox16.Text = "##1##" & vbLf & RichTextBox4.Text & vbLf & "##2##" & vbLf & RichTextBox5.Text & vbLf & "##3##" & vbLf & RichTextBox6.Text & vbLf & "##4##" & vbLf & RichTextBox7.Text & vbLf & "##5##" & vbLf & RichTextBox8.Text & vbLf & "##6##" & vbLf & RichTextBox10.Text & vbLf & "##7##" & vbLf & RichTextBox11.Text & vbLf & "##8##" & vbLf & RichTextBox12.Text & vbLf & "##9##" & vbLf & RichTextBox13.Text & vbLf & "##10##" & vbLf & RichTextBox14.Text & vbLf & "##11##" & vbLf & RichTextBox15.Text & vbLf & "##12##" & vbLf
+        RichTextBox16.SaveFile(pfad & "\Hundertf\" & IniFile.ReadValue(kundendatei, "Kunde", "Name", "fehler") & "," & IniFile.ReadValue(kundendatei, "Kunde", "Vorname", "fehler") & "," & hund & ".htf", RichTextBoxStreamType.RichText)
 
     End Sub
 

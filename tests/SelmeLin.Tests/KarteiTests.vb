@@ -97,6 +97,9 @@ Public Class KarteiTests
         f.CheckBox8.Checked = True
         f.RadioButton7.Checked = True
         Dim neu() As String = abschnitte.Select(Function(a) a & " neu").ToArray()
+        neu(1) = "Zeile eins" & vbLf & "Hüfte steif"
+        neu(2) = ""
+        neu(3) = ""
         Dim felder() As RichTextBox = {f.RichTextBox4, f.RichTextBox5, f.RichTextBox6, f.RichTextBox7, f.RichTextBox8, f.RichTextBox10, f.RichTextBox11, f.RichTextBox12, f.RichTextBox13, f.RichTextBox14, f.RichTextBox15}
         For i As Integer = 0 To 10
             felder(i).Text = neu(i)

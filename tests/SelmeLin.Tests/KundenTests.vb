@@ -73,7 +73,7 @@ Public Class KundenTests
         f.ComboBox2.SelectedItem = "Herr"
         f.TextBox8.Text = "Neue Str. 5"
         f.TextBox11.Text = "neu@example.org"
-        f.RichTextBox1.Text = "Anruf "
+        f.RichTextBox1.Text = "Zeile A" & vbLf & "Grüße "
         f.DateTimePicker1.Value = New Date(2026, 12, 24)
 
         f.Button14.PerformClick()
@@ -83,7 +83,7 @@ Public Class KundenTests
         Assert.Equal("Herr", IniFile.ReadValue(ini, "Kunde", "Anrede", "-"))
         Assert.Equal("Neue Str. 5", IniFile.ReadValue(ini, "Kunde", "Strasse", "-"))
         Assert.Equal("neu@example.org", IniFile.ReadValue(ini, "Kunde", "email", "-"))
-        Assert.Equal("Anruf 24.12.2026", f.RichTextBox1.Text.Trim())
+        Assert.Equal("Zeile A" & vbLf & "Grüße 24.12.2026", f.RichTextBox1.Text.Trim())
     End Sub
 
     <Fact>
