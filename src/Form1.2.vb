@@ -77,11 +77,11 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        ' Runs on first start and whenever the program folder has changed. It then overwrites
-        ' every invoice, free-field and treadmill setting below with these defaults, not just the
-        ' path.
-        If GetSetting("pt4", "prog", "pfad", "fehler") = "fehler" Or GetSetting("pt4", "prog", "pfad", "fehler") <> Directory.GetCurrentDirectory.ToString() Then
-            SaveSetting("pt4", "prog", "pfad", Directory.GetCurrentDirectory.ToString())
+        ' Runs on first start and whenever the program folder, the folder of SelmeLin.exe whatever
+        ' the working directory, has changed. It then overwrites every invoice, free-field and
+        ' treadmill setting below with these defaults, not just the path.
+        If GetSetting("pt4", "prog", "pfad", "fehler") = "fehler" Or GetSetting("pt4", "prog", "pfad", "fehler") <> My.Application.Info.DirectoryPath Then
+            SaveSetting("pt4", "prog", "pfad", My.Application.Info.DirectoryPath)
             'Standart Register einträge für das Programm
             'Auswahl für die anzuzeigen des Eigebenörder in Rechnungserstellung
             SaveSetting("pt4", "rechnung", "datum", "true")

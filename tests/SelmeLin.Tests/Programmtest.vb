@@ -6,23 +6,22 @@ Imports NPOI.SS.Util
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Each test gets its own program folder, laid out as the build lays it out, with the stand-ins
-''' registered as the README's start command registers them; Starten then creates Form1 as
-''' My.Application does.
+''' Each test runs in the program folder that the build lays out beside SelmeLin.exe, with empty
+''' data folders and the stand-ins registered as the README's start command registers them;
+''' Starten then creates Form1 as My.Application does.
 ''' </summary>
 Public MustInherit Class Programmtest
     Implements IDisposable
 
-    Protected ReadOnly Ordner As String = Path.Combine(Path.GetTempPath(), "SelmeLin-" & Guid.NewGuid().ToString("N"))
+    Protected ReadOnly Ordner As String = Path.GetDirectoryName(GetType(Form1).Assembly.Location)
+    Private ReadOnly produkte() As Byte = File.ReadAllBytes(Path.Combine(Ordner, "Produkte", "standart.pt4"))
 
     Protected Sub New()
-        Dim quelle As String = AppDomain.CurrentDomain.BaseDirectory
-        For Each unterordner As String In New String() {"Kunden", "Kundendaten", "Hundertf", "rtf", "pic", "Produkte"}
+        For Each unterordner As String In New String() {"Kunden", "Kundendaten", "Hundertf", "rtf"}
+            If Directory.Exists(Path.Combine(Ordner, unterordner)) Then Directory.Delete(Path.Combine(Ordner, unterordner), True)
             Directory.CreateDirectory(Path.Combine(Ordner, unterordner))
         Next
-        For Each datei As String In New String() {"neu.knd", "neu.ktf", "neu.htf", "rechnung.xls", "laufband.xls", "Produkte/standart.pt4", "pic/kundeon.bmp", "pic/karteion.bmp", "pic/laufbandon.bmp", "pic/hundnoimg.jpg"}
-            File.Copy(Path.Combine(quelle, datei), Path.Combine(Ordner, datei))
-        Next
+        File.Delete(Path.Combine(Ordner, "analog.txt"))
         Directory.SetCurrentDirectory(Ordner)
         ' Every test starts as the first start in its folder: no settings left from another test.
         For Each programm As String In {"pt4", "aquapc"}
@@ -81,7 +80,7 @@ Public MustInherit Class Programmtest
         Global.SelmeLin.My.MyProject.Forms.Form3 = Nothing
         Global.SelmeLin.My.MyProject.Forms.Form4 = Nothing
         Directory.SetCurrentDirectory(Path.GetTempPath())
-        Directory.Delete(Ordner, True)
+        File.WriteAllBytes(Path.Combine(Ordner, "Produkte", "standart.pt4"), produkte)
     End Sub
 
     ''' <summary>Raises an event of a control or timer the way Windows Forms raises it, e.g. "OnClick".</summary>
@@ -90,16 +89,18 @@ Public MustInherit Class Programmtest
     End Sub
 
     ''' <summary>
-    ''' Runs aktion and answers every message box or dialog that it opens with antwort at once, so
-    ''' that no test waits on one; returns how many were answered.
+    ''' Runs aktion and answers every message box or dialog that it opens with antwort, so that no
+    ''' test waits on one; returns how many were answered. OK is given as a user gives it, through
+    ''' the accept button: Mono's file dialog returns OK only that way, and only once it has drawn
+    ''' its pictures' thumbnails (hence the pause before an answer).
     ''' </summary>
     Protected Shared Function Beantworten(ByVal antwort As DialogResult, ByVal aktion As Action) As Integer
         Dim anzahl As Integer = 0
-        Dim uhr As New Timer With {.Interval = 20}
+        Dim uhr As New Timer With {.Interval = 200}
         AddHandler uhr.Tick, Sub()
                                  For Each fenster As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                      If fenster.Modal And fenster.Visible Then
-                                         fenster.DialogResult = antwort
+                                         If antwort = DialogResult.OK AndAlso fenster.AcceptButton IsNot Nothing Then fenster.AcceptButton.PerformClick() Else fenster.DialogResult = antwort
                                          anzahl += 1
                                      End If
                                  Next
