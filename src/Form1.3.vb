@@ -143,6 +143,10 @@ Partial Public Class Form1
         If kundegewählt = False Then
             Exit Sub
         End If
+        If IniFile.ReadValue(kundendatei, TextBox4.Text, "Name", Nothing) <> Nothing Then
+            MsgBox("Ein Hund unter diesem Namen existiert bereits.")
+            Exit Sub
+        End If
         ' einen Hund anlegen: 
         IniFile.schreibe(kundendatei, TextBox4.Text, "Name", TextBox4.Text)
         IniFile.schreibe(kundendatei, TextBox4.Text, "Alter", "-")
@@ -505,7 +509,7 @@ Partial Public Class Form1
 
 
     Private Sub Label41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label41.Click
-        OpenFileDialog1.ShowDialog()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         Dim path As String = OpenFileDialog1.FileName
 

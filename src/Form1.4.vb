@@ -62,9 +62,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
-        ' The unit label is only set when abrechnung is "0". Otherwise it keeps its previous text.
+        ' The unit label shows pieces when abrechnung is "0", otherwise "-" as produkte_laden does.
         If IniFile.ReadValue(datensatz, ListBox2.SelectedItem, "abrechnung", "0") = "0" Then
             Label88.Text = " Stck. :  "
+        Else
+            Label88.Text = "-"
         End If
     End Sub
 

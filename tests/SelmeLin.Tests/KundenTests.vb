@@ -107,7 +107,7 @@ Public Class KundenTests
 
     <Fact>
     Public Sub Neuer_Hund_wird_angelegt_und_gewählt()
-        Kunde("Huber", "Eva", "[Bello]", "Name=Bello")
+        Kunde("Huber", "Eva", "[Bello]", "Name=Bello", "Rasse=Dackel")
         Dim f As Form1 = Starten()
         Wählen(f, "Huber,Eva")
         f.TextBox4.Text = "Rex"
@@ -121,12 +121,15 @@ Public Class KundenTests
         Assert.Equal("Rex", f.ComboBox1.Text)
         Assert.Equal("Rex", f.Label26.Text)
         Assert.Equal("0", f.Label34.Text)
+        f.TextBox4.Text = "bello"
+        Assert.Equal(1, Beantworten(DialogResult.OK, AddressOf f.Button4.PerformClick))
+        Assert.Equal("Dackel", IniFile.ReadValue(ini, "Bello", "Rasse", "-"))
     End Sub
 
     <Fact>
     Public Sub Hundefoto_wird_gespeichert_und_ohne_Datei_zurückgesetzt()
         Dim f As Form1 = Huber_mit_Bello({}, "[Bello]", "Name=Bello", "Foto=no")
-        Dim foto As String = Path.Combine(Ordner, "bello.jpg")
+        Dim foto As String = Path.Combine(Ordner, "Kundendaten", "bello.jpg")
         File.Copy(Path.Combine(Ordner, "pic", "hundnoimg.jpg"), foto)
         f.Button5.PerformClick()
         f.OpenFileDialog1.FileName = foto
@@ -137,6 +140,9 @@ Public Class KundenTests
         Assert.Equal(foto, IniFile.ReadValue(ini, "Bello", "Foto", "-"))
         File.Delete(foto)
         f.hundlesenkurz()
+        Assert.Equal("no", IniFile.ReadValue(ini, "Bello", "Foto", "-"))
+        File.Copy(Path.Combine(Ordner, "pic", "hundnoimg.jpg"), foto)
+        Assert.Equal(1, Beantworten(DialogResult.Cancel, Sub() Auslösen(f.Label41, "OnClick")))
         Assert.Equal("no", IniFile.ReadValue(ini, "Bello", "Foto", "-"))
     End Sub
 End Class

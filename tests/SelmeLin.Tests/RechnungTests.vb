@@ -45,6 +45,8 @@ Public Class RechnungTests
         Dim datei As String = Path.Combine(daten, Rechnung(15367))
         Assert.Equal(New String() {"Gelenköl 100 ml", "12,50", "2", " Stck. :  "}, {"A19", "E19", "C19", "B19"}.Select(Function(a) Zelle(datei, a)).ToArray())
         Assert.Equal("Physiotherapie 30 Minuten", Zelle(datei, "A20"))
+        Posten(f, "Anfahrt", 12)
+        Assert.Equal("-", Zelle(datei, "B21"))
         Assert.Contains("Gelenköl 100 ml 2 x  Stck. :  ", f.RichTextBox14.Text)
     End Sub
 
