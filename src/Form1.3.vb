@@ -185,6 +185,7 @@ Partial Public Class Form1
 
         'Bild aus Datei laden
         If IniFile.ReadValue(kundendatei, ComboBox1.Text, "Foto", "no") = "no" Then
+            If PictureBox5.Image IsNot Nothing Then PictureBox5.Image.Dispose()
             PictureBox5.Image = New Bitmap(IO.Path.Combine(pfad, "pic", "hundnoimg.jpg"))
             Label35.Text = "Kein Foto ausgewählt ..."
         Else
@@ -200,6 +201,7 @@ Partial Public Class Form1
             ' The photo is referenced by its absolute path, not copied; if the file is gone the
             ' entry is reset to "no".
             If IO.File.Exists(test) Then
+                If PictureBox5.Image IsNot Nothing Then PictureBox5.Image.Dispose()
                 PictureBox5.Image = New Bitmap(test)
             Else
                 IniFile.schreibe(kundendatei, ComboBox1.Text, "Foto", "no")
@@ -264,7 +266,9 @@ Partial Public Class Form1
         ' Drawn immediately on g; grafik_laden afterwards draws all stored markers again from the
         ' INI file.
         g.FillRectangle(Brushes.Red, x, y, 12, 12)
-        g.DrawString(a, New Font("Arial", 9, FontStyle.Bold), Brushes.White, x, y)
+        Using schrift As New Font("Arial", 9, FontStyle.Bold)
+            g.DrawString(a, schrift, Brushes.White, x, y)
+        End Using
         IniFile.schreibe(kundendatei, hund, "gra" & a, "true")
         IniFile.schreibe(kundendatei, hund, "gra" & a & "posx", x)
         IniFile.schreibe(kundendatei, hund, "gra" & a & "posy", y)
@@ -314,7 +318,9 @@ Partial Public Class Form1
                 Dim x As Single = IniFile.ReadValue(kundendatei, hund, "gra" & a & "posx", "0")
                 Dim y As Single = IniFile.ReadValue(kundendatei, hund, "gra" & a & "posy", "0")
                 g.FillRectangle(Brushes.Red, x, y, 12, 12)
-                g.DrawString(a, New Font("Arial", 9, FontStyle.Bold), Brushes.White, x, y)
+                Using schrift As New Font("Arial", 9, FontStyle.Bold)
+                    g.DrawString(a, schrift, Brushes.White, x, y)
+                End Using
             End If
         Next
     End Sub
@@ -323,9 +329,11 @@ Partial Public Class Form1
         GroupBox2.Refresh()
         grafik_laden()
         If IniFile.ReadValue(kundendatei, hund, "Foto", "no") = "no" Then
+            If PictureBox6.Image IsNot Nothing Then PictureBox6.Image.Dispose()
             PictureBox6.Image = New Bitmap(IO.Path.Combine(pfad, "pic", "hundnoimg.jpg"))
         Else
             If IO.File.Exists(IniFile.ReadValue(kundendatei, hund, "Foto", "error")) Then
+                If PictureBox6.Image IsNot Nothing Then PictureBox6.Image.Dispose()
                 PictureBox6.Image = New Bitmap(IniFile.ReadValue(kundendatei, hund, "Foto", "error"))
             End If
         End If

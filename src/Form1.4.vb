@@ -115,6 +115,7 @@ Partial Public Class Form1
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim Fontz As New Font("Arial", 10, FontStyle.Regular)
         e.Graphics.DrawString(RichTextBox17.Text, Fontz, Brushes.Black, 100, 25)
+        Fontz.Dispose()
 
     End Sub
 
@@ -178,9 +179,9 @@ Partial Public Class Form1
         If GetSetting("pt4", "rechnung", "datum", "-") = True Then Excel.range(cell).value = Date.Now.ToShortDateString()
         cell = GetSetting("pt4", "rechnung", "XRechnr", "-")
         If GetSetting("pt4", "rechnung", "nr", "-") = True Then
-            Excel.range(cell).value = GetSetting("pt4", "rechnung", "rechnr", "-")
+            Excel.range(cell).value = GetSetting("pt4", "rechnung", "rechnr", "1")
         End If
-        SaveSetting("pt4", "rechnung", "rechnr", CStr(CInt(GetSetting("pt4", "rechnung", "rechnr", "1600")) + 1))
+        SaveSetting("pt4", "rechnung", "rechnr", CStr(CInt(GetSetting("pt4", "rechnung", "rechnr", "1")) + 1))
         excelline = CInt(GetSetting("pt4", "rechnung", "XStartzeile", "-"))
 
     End Sub
@@ -250,8 +251,8 @@ Partial Public Class Form1
 
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         Distance = 0
-        ' The start time is set here, at the button press. Elapsed time and average speed
-        ' therefore include the wait until Timer2 sees the belt moving.
+        ' The start time is set again when Timer2 sees the belt moving, so elapsed time and
+        ' average speed leave out the wait.
         now = Date.Now
         Timer1.Enabled = False
         Timer2.Enabled = True
@@ -266,11 +267,13 @@ Partial Public Class Form1
 
         If CheckBox5.Checked = True Then
             If vmax / auflösung * usbint.lese_analog(1) > GetSetting("pt4", "Laufband", "interval", "0") Then
+                now = Date.Now
                 Timer1.Enabled = True
                 Timer2.Enabled = False
             End If
         Else
             If vmax / auflösung * usbint.lese_analog(1) > 0.5 Then
+                now = Date.Now
                 Timer1.Enabled = True
                 Timer2.Enabled = False
             End If

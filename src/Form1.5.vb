@@ -41,13 +41,14 @@ Partial Public Class Form1
             MsgBox("Bitte wählen Sie erst einen Kunden bzw. Hund aus.")
             Exit Sub
         End If
-        ' From here, a failed copy or open is skipped without any message.
+        ' From here, a failed copy or open is skipped, and a message at the end tells of it.
         On Error Resume Next
         If System.IO.File.Exists(pfad & "\Kundendaten\" & Label19.Text & "_" & Label20.Text & "\laufband_" & hund & "_APC.xls") = False Then
             System.IO.File.Copy(pfad & "\laufband.xls", pfad & "\Kundendaten\" & Label19.Text & "_" & Label20.Text & "\laufband_" & hund & "_APC.xls")
         End If
         Excel.workbooks.Open(pfad & "\Kundendaten\" & Label19.Text & "_" & Label20.Text & "\laufband_" & hund & "_APC.xls", , False) 'open file
         Excel.visible = True
+        If Err.Number <> 0 Then MsgBox("Das Laufbandprotokoll konnte nicht geöffnet werden: " & Err.Description)
     End Sub
 
 

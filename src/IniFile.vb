@@ -107,9 +107,8 @@ Module IniFile
         ' dateipfad path to ini file
         ' Returns: true wenn sade geht
         ' ******************************************************************
-        Call WritePrivateProfileString(schlüssel, Nothing, "", dateipfad)
-        ' True is returned whatever the API reports.
-        löschen = True
+        ' False when the API reports that the file could not be written.
+        löschen = WritePrivateProfileString(schlüssel, Nothing, "", dateipfad) <> 0
     End Function
 
 End Module
