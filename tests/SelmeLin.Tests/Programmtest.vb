@@ -79,7 +79,6 @@ Public MustInherit Class Programmtest
         Global.SelmeLin.My.MyProject.Forms.Form2 = Nothing
         Global.SelmeLin.My.MyProject.Forms.Form3 = Nothing
         Global.SelmeLin.My.MyProject.Forms.Form4 = Nothing
-        Directory.SetCurrentDirectory(Path.GetTempPath())
         File.WriteAllBytes(Path.Combine(Ordner, "Produkte", "standart.pt4"), produkte)
     End Sub
 
