@@ -1,7 +1,6 @@
 Imports Ionic.Zip
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ' Tab 6 (kundenverwaltung)
 

@@ -4,7 +4,6 @@ Imports System.IO.Ports
 Imports System.IO
 Imports System.Drawing.Printing.PrinterSettings
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Private Sub Button21_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         ' Both a customer and a dog must be chosen before any file is touched.

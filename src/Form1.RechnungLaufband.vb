@@ -1,7 +1,6 @@
 Imports System.Drawing.Printing
 Imports System.IO
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Public pfad As String
     Dim kundendatei As String

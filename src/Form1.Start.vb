@@ -9,8 +9,6 @@ Imports System.Drawing
 
 Partial Public Class Form1
 
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     Friend WithEvents Label90 As System.Windows.Forms.Label
     Friend WithEvents ListBox3 As System.Windows.Forms.ListBox
