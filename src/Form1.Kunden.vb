@@ -1,5 +1,3 @@
-Imports Ionic.Zip
-
 Partial Public Class Form1
 
     ' Tab 6 (kundenverwaltung)

@@ -1,8 +1,3 @@
-Imports System.Media
-
-Imports System.IO.Ports
-Imports System.IO
-Imports System.Drawing.Printing.PrinterSettings
 Partial Public Class Form1
 
     Private Sub Button21_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click

@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 Imports System.IO
 Partial Public Class Form1
 

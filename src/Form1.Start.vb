@@ -1,11 +1,5 @@
-Imports System
-Imports System.IO.File
 Imports System.IO.Directory
 Imports System.IO
-Imports System.Security.Cryptography
-Imports Microsoft.VisualBasic.FileIO
-Imports Microsoft.VisualBasic
-Imports System.Drawing
 
 Partial Public Class Form1
 
