@@ -187,19 +187,19 @@ Partial Public Class Form1
             Label35.Text = "Kein Foto ausgewählt ..."
         Else
             Label35.Text = "Bild:"
-            Dim test As String = IniFile.ReadValue(kundendatei, ComboBox1.Text, "Foto", "-")
+            Dim foto As String = IniFile.ReadValue(kundendatei, ComboBox1.Text, "Foto", "-")
 
             ' A value of "fehler" is reset to "no".
-            If test = "fehler" Then
+            If foto = "fehler" Then
                 IniFile.schreibe(kundendatei, ComboBox1.Text, "Foto", "no")
                 Exit Sub
             End If
 
             ' The photo is referenced by its absolute path, not copied; if the file is gone the
             ' entry is reset to "no".
-            If IO.File.Exists(test) Then
+            If IO.File.Exists(foto) Then
                 If PictureBox5.Image IsNot Nothing Then PictureBox5.Image.Dispose()
-                PictureBox5.Image = New Bitmap(test)
+                PictureBox5.Image = New Bitmap(foto)
             Else
                 IniFile.schreibe(kundendatei, ComboBox1.Text, "Foto", "no")
 

@@ -4,7 +4,7 @@ Partial Public Class Form1
     Public pfad As String
     Dim kundendatei As String
     Public datensatz As String
-    Private Excel As Object, excelline As Integer, tspan As TimeSpan, tspani As TimeSpan, now As Date, nowi As Date
+    Private Excel As Object, excelline As Integer, tspan As TimeSpan, tspani As TimeSpan, messbeginn As Date, intervallbeginn As Date
     Private vmax As Single
     Private auflösung As Single
     Private Distance As Single
@@ -111,9 +111,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim Fontz As New Font("Arial", 10, FontStyle.Regular)
-        e.Graphics.DrawString(RichTextBox17.Text, Fontz, Brushes.Black, 100, 25)
-        Fontz.Dispose()
+        Dim schrift As New Font("Arial", 10, FontStyle.Regular)
+        e.Graphics.DrawString(RichTextBox17.Text, schrift, Brushes.Black, 100, 25)
+        schrift.Dispose()
 
     End Sub
 
@@ -125,12 +125,12 @@ Partial Public Class Form1
     End Sub
 
     Public Sub rechnungen_laden()
-        Dim files() As String, anzahl As Integer, i As Integer, Pfadz As String
+        Dim files() As String, anzahl As Integer, i As Integer, kundenordner As String
 
-        Pfadz = pfad & "\Kundendaten\" & Label19.Text & "_" & Label20.Text & "\"
+        kundenordner = pfad & "\Kundendaten\" & Label19.Text & "_" & Label20.Text & "\"
 
         ' This throws if the customer's folder does not exist.
-        files = Directory.GetFiles(Pfadz)
+        files = Directory.GetFiles(kundenordner)
         anzahl = files.GetLength(0)
         i = 0
         ListBox3.Items.Clear()
@@ -153,15 +153,15 @@ Partial Public Class Form1
     End Sub
 
     Public Sub rechnung_öffnen()
-        Dim pfadx As String, cell As String
+        Dim rechnungsdatei As String, cell As String
         ' The file is named after the current invoice number. The number is only increased at the
         ' end, and an existing file with the same name is replaced by a fresh copy of the
         ' template.
-        pfadx = pfad & "\Kundendaten\" & Label19.Text & "_" & Label20.Text & "\" & GetSetting("pt4", "rechnung", "rechnr", "1") & "_" & Date.Now.ToShortDateString() & ".xls"
-        If File.Exists(pfadx) Then File.Delete(pfadx)
-        System.IO.File.Copy(pfad & "\rechnung.xls", pfadx)
+        rechnungsdatei = pfad & "\Kundendaten\" & Label19.Text & "_" & Label20.Text & "\" & GetSetting("pt4", "rechnung", "rechnr", "1") & "_" & Date.Now.ToShortDateString() & ".xls"
+        If File.Exists(rechnungsdatei) Then File.Delete(rechnungsdatei)
+        System.IO.File.Copy(pfad & "\rechnung.xls", rechnungsdatei)
 
-        Excel.workbooks.Open(pfadx, , False)
+        Excel.workbooks.Open(rechnungsdatei, , False)
         Excel.Visible = True
 
         cell = GetSetting("pt4", "rechnung", "XAnrede", "-")
@@ -192,7 +192,7 @@ Partial Public Class Form1
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim v As Single
-        tspan = Date.Now.Subtract(now)
+        tspan = Date.Now.Subtract(messbeginn)
 
         Label80.Text = Format(tspan.Hours, "00") & ":" + Format(tspan.Minutes, "00") & ":" & Format(tspan.Seconds, "00")
         ' The raw analog reading is scaled linearly to km/h. For example, with vmax 20 and
@@ -238,7 +238,7 @@ Partial Public Class Form1
 
     Private Sub Button22_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         Distance = 0
-        now = Date.Now
+        messbeginn = Date.Now
         Label93.Text = "0"
         Label99.Text = "-"
         Label100.Text = "-"
@@ -251,7 +251,7 @@ Partial Public Class Form1
         Distance = 0
         ' The start time is set again when Timer2 sees the belt moving, so elapsed time and
         ' average speed leave out the wait.
-        now = Date.Now
+        messbeginn = Date.Now
         Timer1.Enabled = False
         Timer2.Enabled = True
         Label91.Text = "Warte auf anlaufen"
@@ -265,13 +265,13 @@ Partial Public Class Form1
 
         If CheckBox5.Checked = True Then
             If vmax / auflösung * usbint.lese_analog(1) > GetSetting("pt4", "Laufband", "interval", "0") Then
-                now = Date.Now
+                messbeginn = Date.Now
                 Timer1.Enabled = True
                 Timer2.Enabled = False
             End If
         Else
             If vmax / auflösung * usbint.lese_analog(1) > 0.5 Then
-                now = Date.Now
+                messbeginn = Date.Now
                 Timer1.Enabled = True
                 Timer2.Enabled = False
             End If
@@ -310,7 +310,7 @@ Partial Public Class Form1
         If merke = False Then Exit Sub
         Label93.Text = CInt(Label93.Text) + 1
         Label99.Text = Strings.Left(maxvi, 3) & " km/h"
-        tspani = Date.Now.Subtract(nowi)
+        tspani = Date.Now.Subtract(intervallbeginn)
         Label101.Text = Format(tspani.Hours, "00") & ":" + Format(tspani.Minutes, "00") & ":" & Format(tspani.Seconds, "00")
         Label102.Text = Format(IntervalDistance, "#") & " m"
         Label100.Text = Format(IntervalDistance / 1000 / (tspani.TotalSeconds / 3600), "0.0") & " km/h"
@@ -322,7 +322,7 @@ Partial Public Class Form1
     Sub grossi()
         If merke Then Exit Sub
         merke = True
-        nowi = Date.Now
+        intervallbeginn = Date.Now
 
 
     End Sub

@@ -251,15 +251,15 @@ Partial Public Class Form1
         Dim j As Integer
 
 
-        Dim filescount() As String = GetFiles(pfad & "\Kunden")
-        j = filescount.GetLength(0)
+        Dim kundendateien() As String = GetFiles(pfad & "\Kunden")
+        j = kundendateien.GetLength(0)
 
         i = 0
         ListBox1.Items.Clear()
         ' Items are added in the order GetFiles returns. An empty folder leaves the list empty.
         For i = 1 To j
             ' A missing key shows "ini-error" in the list instead of failing.
-            ListBox1.Items.Add(IniFile.ReadValue(filescount(i - 1), "Kunde", "Name", "ini-error") & "," & IniFile.ReadValue(filescount(i - 1), "Kunde", "Vorname", "ini-error"))
+            ListBox1.Items.Add(IniFile.ReadValue(kundendateien(i - 1), "Kunde", "Name", "ini-error") & "," & IniFile.ReadValue(kundendateien(i - 1), "Kunde", "Vorname", "ini-error"))
         Next
 
     End Sub

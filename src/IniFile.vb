@@ -13,8 +13,8 @@ Module IniFile
       Alias "WritePrivateProfileStringA" ( _
       <MarshalAs(UnmanagedType.LPStr)> ByVal lpApplicationname As String, _
       <MarshalAs(UnmanagedType.LPStr)> ByVal lpKeyName As String, _
-      <MarshalAs(UnmanagedType.LPStr)> ByVal lsString As String, _
-      <MarshalAs(UnmanagedType.LPStr)> ByVal lplFilename As String) As Integer
+      <MarshalAs(UnmanagedType.LPStr)> ByVal lpString As String, _
+      <MarshalAs(UnmanagedType.LPStr)> ByVal lpFileName As String) As Integer
     ' The WritePrivateProfileString function copies a string into the specified section of 
     ' an initialization file. The following sub uses this function in a simple way to copy 
     ' the specified Setting with your value in the specific Key into the ini file. 
