@@ -234,9 +234,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
-        Dim test As String
-        test = DateTimePicker1.Value.ToShortDateString
-        RichTextBox1.AppendText(test)
+        RichTextBox1.AppendText(DateTimePicker1.Value.ToShortDateString)
     End Sub
 
     ' Tab 7 (kundenkartei)
@@ -566,8 +564,7 @@ Partial Public Class Form1
             End If
         Next zaehler
 
-        Dim test As Integer = ListBox2.Items.Count
-        If test > 0 Then
+        If ListBox2.Items.Count > 0 Then
             ListBox2.SelectedIndex = 0
             Button20.Enabled = True
             Button23.Enabled = True

@@ -77,13 +77,13 @@ Partial Public Class Form1
 
         ' Column letters come from settings, with A, B, C and E as defaults. The row is excelline,
         ' which starts at XStartzeile when an invoice is opened.
-        zeile = GetSetting("pt4", "rechnung", "XArtikel", "A") & CStr(excelline)
+        zeile = GetSetting("pt4", "rechnung", "XArtikel", "A") & excelline
         Excel.range(zeile).value = IniFile.ReadValue(datensatz, ListBox2.SelectedItem, "text", "?")
-        zeile = GetSetting("pt4", "rechnung", "XPreis", "B") & CStr(excelline)
+        zeile = GetSetting("pt4", "rechnung", "XPreis", "B") & excelline
         Excel.range(zeile).value = IniFile.ReadValue(datensatz, ListBox2.SelectedItem, "preis", "1")
-        zeile = GetSetting("pt4", "rechnung", "XMenge", "C") & CStr(excelline)
+        zeile = GetSetting("pt4", "rechnung", "XMenge", "C") & excelline
         Excel.range(zeile).value = NumericUpDown2.Value
-        zeile = GetSetting("pt4", "rechnung", "XVE", "E") & CStr(excelline)
+        zeile = GetSetting("pt4", "rechnung", "XVE", "E") & excelline
         Excel.range(zeile).value = Label88.Text
 
         excelline = excelline + 1
@@ -164,7 +164,6 @@ Partial Public Class Form1
         Excel.workbooks.Open(rechnungsdatei, , False)
         Excel.Visible = True
 
-        cell = GetSetting("pt4", "rechnung", "XAnrede", "-")
         cell = GetSetting("pt4", "rechnung", "XAnrede", "-")
         Excel.range(cell).value = IniFile.ReadValue(kundendatei, "Kunde", "Anrede", "-")
         cell = GetSetting("pt4", "rechnung", "XName", "-")

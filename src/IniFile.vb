@@ -80,7 +80,6 @@ Module IniFile
         ' ******************************************************************
         Dim sBuffer As String
         Dim lBufferSize, lLen As Integer
-        Dim tmpArray() As String
 
         lBufferSize = 32767
         sBuffer = Space$(lBufferSize)
@@ -94,8 +93,7 @@ Module IniFile
         sBuffer = Left$(sBuffer, lLen)
         ' A missing file or one without sections gives lLen 0, and Split then returns a single
         ' empty element.
-        tmpArray = Split(sBuffer, vbNullChar)
-        schlüssel = tmpArray
+        schlüssel = Split(sBuffer, vbNullChar)
     End Function
 
     ''' <summary>

@@ -83,12 +83,10 @@ Module usbint
         ' Parameters: Kanal    - Nummer des Kanals (1 oder 2)
         ' Returns: Analogwert
         ' ******************************************************************
-        Dim meinKanal As Integer
         Dim Anzahl_daten As Integer ' ausgelesene U/min
-        meinKanal = Kanal  'Kanal (1 oder 2)
         ' The call blocks until the driver answers. The raw reading is returned with no scaling or
         ' averaging.
-        Anzahl_daten = ReadAnalogChannel(meinKanal)
+        Anzahl_daten = ReadAnalogChannel(Kanal)
         Return Anzahl_daten
     End Function
 
