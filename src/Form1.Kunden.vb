@@ -1,6 +1,6 @@
 Partial Public Class Form1
 
-    ' Tab 6 (kundenverwaltung)
+    ' Kundenverwaltung
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If ListBox1.SelectedItem = Nothing Then
@@ -237,7 +237,7 @@ Partial Public Class Form1
         RichTextBox1.AppendText(DateTimePicker1.Value.ToShortDateString)
     End Sub
 
-    ' Tab 7 (kundenkartei)
+    ' Kundenkartei
 
     Private Sub PictureBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox7.Click
         ' While grastatus is 0 no new marker is placed.
