@@ -49,11 +49,11 @@ Partial Public Class Form1
         'Prüft, ob die angegebene Office-Applikation installiert ist.
         'Benötigt "nComponent" vom Type: MSOfficeComponent
         Dim cApplication As String = Choose(nComponent + 1, "Access.Application", "Excel.Application", "Outlook.Application", "PowerPoint.Application", "Word.Application")
-        Dim officeApp As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot
+        Dim classesRoot As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.ClassesRoot
 
         ' Only checks that the ProgID is registered under HKEY_CLASSES_ROOT. It does not start the
         ' application.
-        Return Not officeApp.OpenSubKey(cApplication) Is Nothing
+        Return Not classesRoot.OpenSubKey(cApplication) Is Nothing
 
     End Function
 
