@@ -308,16 +308,16 @@ Partial Public Class Form1
         ' zeichnet alle gespeicherten Markierungen 1 bis 5 des Hundes auf PictureBox7
         g = PictureBox7.CreateGraphics()
         Dim a As Integer
-        For a = 1 To 5
-            If IniFile.ReadValue(kundendatei, hund, "gra" & a, "false") = "true" Then
-                Dim x As Single = IniFile.ReadValue(kundendatei, hund, "gra" & a & "posx", "0")
-                Dim y As Single = IniFile.ReadValue(kundendatei, hund, "gra" & a & "posy", "0")
-                g.FillRectangle(Brushes.Red, x, y, 12, 12)
-                Using schrift As New Font("Arial", 9, FontStyle.Bold)
+        Using schrift As New Font("Arial", 9, FontStyle.Bold)
+            For a = 1 To 5
+                If IniFile.ReadValue(kundendatei, hund, "gra" & a, "false") = "true" Then
+                    Dim x As Single = IniFile.ReadValue(kundendatei, hund, "gra" & a & "posx", "0")
+                    Dim y As Single = IniFile.ReadValue(kundendatei, hund, "gra" & a & "posy", "0")
+                    g.FillRectangle(Brushes.Red, x, y, 12, 12)
                     g.DrawString(a, schrift, Brushes.White, x, y)
-                End Using
-            End If
-        Next
+                End If
+            Next
+        End Using
     End Sub
 
     Public Sub kundenkartei_laden()

@@ -111,9 +111,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
-        Dim schrift As New Font("Arial", 10, FontStyle.Regular)
-        e.Graphics.DrawString(RichTextBox17.Text, schrift, Brushes.Black, 100, 25)
-        schrift.Dispose()
+        Using schrift As New Font("Arial", 10, FontStyle.Regular)
+            e.Graphics.DrawString(RichTextBox17.Text, schrift, Brushes.Black, 100, 25)
+        End Using
 
     End Sub
 
@@ -125,12 +125,10 @@ Partial Public Class Form1
     End Sub
 
     Public Sub rechnungen_laden()
-        Dim files() As String, anzahl As Integer, i As Integer, kundenordner As String
-
-        kundenordner = pfad & "\Kundendaten\" & Label19.Text & "_" & Label20.Text & "\"
+        Dim files() As String, anzahl As Integer, i As Integer
 
         ' This throws if the customer's folder does not exist.
-        files = Directory.GetFiles(kundenordner)
+        files = Directory.GetFiles(pfad & "\Kundendaten\" & Label19.Text & "_" & Label20.Text & "\")
         anzahl = files.GetLength(0)
         i = 0
         ListBox3.Items.Clear()
